@@ -64,7 +64,7 @@ Partial Public Class Form5
         '
         'OleDbSelectCommand16
         '
-        Me.OleDbSelectCommand16.CommandText = "SELECT Antal, [Budets namn], Datumankomstgods, Datummärkning, Datumplaceringrum, Godsavsändare, Husbenämning, Husplan, ID, Inläggningsdatum, Inventarielokal, Inventeringsdatum, [Köptav/säljare], Leveransadress, Mottagetav, Märkningsnummer, Organisation, Organisationsdel, Prishelaleveransen, Prisperstyck, Rum, [Skrot/såld/försvunnen], Såldtill, Transportföretag, Varunamn FROM Inventarier WHERE ([köptav / säljare] LIKE ?)"
+        Me.OleDbSelectCommand16.CommandText = "SELECT Antal, [Budets namn], Datumankomstgods, Datummärkning, Datumplaceringrum, Godsavsändare, Husbenämning, Husplan, ID, Inläggningsdatum, Inventarielokal, Inventeringsdatum, [Köptav/säljare], Leveransadress, Mottagetav, Märkningsnummer, Organisation, Organisationsdel, Prishelaleveransen, Prisperstyck, Rum, [Skrot/såld/försvunnen], Såldtill, Transportföretag, Varunamn FROM Inventarier WHERE ([Köptav/säljare] LIKE ?)"
         Me.OleDbSelectCommand16.Connection = Me.OleDbConnection1
         Me.OleDbSelectCommand16.Parameters.Add(New System.Data.OleDb.OleDbParameter("Param1", System.Data.OleDb.OleDbType.Variant))
         '

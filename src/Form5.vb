@@ -168,4 +168,119 @@ Partial Public Class Form5
     Friend WithEvents OleDbInsertCommand28 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbUpdateCommand28 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbDeleteCommand28 As System.Data.OleDb.OleDbCommand
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        DataSet21.Clear()
+        OleDbDataAdapter1.Fill(DataSet21)
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        OleDbDataAdapter1.Update(DataSet21)
+    End Sub
+
+    ''' <summary>
+    ''' Shows the rows whose field matches the text in that field's box, with % and _ as LIKE's
+    ''' wildcards.
+    ''' </summary>
+    Private Sub Sök(ByVal Adapter As System.Data.OleDb.OleDbDataAdapter, ByVal Fält As System.Windows.Forms.TextBox)
+        Adapter.SelectCommand.Parameters(0).Value = Fält.Text
+        DataSet21.Clear()
+        Adapter.Fill(DataSet21)
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Sök(OleDbDataAdapter2, TextBox24)
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        Sök(OleDbDataAdapter4, TextBox2)
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        Sök(OleDbDataAdapter5, TextBox3)
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        Sök(OleDbDataAdapter6, TextBox4)
+    End Sub
+
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        Sök(OleDbDataAdapter7, TextBox5)
+    End Sub
+
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        Sök(OleDbDataAdapter8, TextBox6)
+    End Sub
+
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+        Sök(OleDbDataAdapter9, TextBox7)
+    End Sub
+
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+        Sök(OleDbDataAdapter10, TextBox8)
+    End Sub
+
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
+        Sök(OleDbDataAdapter11, TextBox9)
+    End Sub
+
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
+        Sök(OleDbDataAdapter12, TextBox10)
+    End Sub
+
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
+        Sök(OleDbDataAdapter13, TextBox11)
+    End Sub
+
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
+        Sök(OleDbDataAdapter14, TextBox1)
+    End Sub
+
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
+        Sök(OleDbDataAdapter15, TextBox12)
+    End Sub
+
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
+        Sök(OleDbDataAdapter16, TextBox13)
+    End Sub
+
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
+        Sök(OleDbDataAdapter17, TextBox14)
+    End Sub
+
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
+        Sök(OleDbDataAdapter18, TextBox15)
+    End Sub
+
+    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
+        Sök(OleDbDataAdapter19, TextBox16)
+    End Sub
+
+    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
+        Sök(OleDbDataAdapter20, TextBox17)
+    End Sub
+
+    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
+        Sök(OleDbDataAdapter21, TextBox18)
+    End Sub
+
+    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
+        Sök(OleDbDataAdapter22, TextBox19)
+    End Sub
+
+    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
+        Sök(OleDbDataAdapter23, TextBox20)
+    End Sub
+
+    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
+        Sök(OleDbDataAdapter24, TextBox21)
+    End Sub
+
+    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
+        Sök(OleDbDataAdapter25, TextBox22)
+    End Sub
+
+    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
+        Sök(OleDbDataAdapter26, TextBox23)
+    End Sub
 End Class
