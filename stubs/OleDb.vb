@@ -40,11 +40,12 @@ Namespace Global.System.Data.OleDb
         End Property
 
         Public Overrides Sub Open()
+            Dim file As String = DataSource
             Dim schema As String = Nothing
-            If Not IO.File.Exists(DataSource) Then
+            If Not IO.File.Exists(file) Then
                 schema = IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ISTE.sql"))
             End If
-            Sqlite = New SqliteConnection("Data Source=" & DataSource)
+            Sqlite = New SqliteConnection("Data Source=" & file)
             Sqlite.Open()
             If schema IsNot Nothing Then
                 Using command As New SqliteCommand(schema, Sqlite)
