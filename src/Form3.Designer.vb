@@ -43,6 +43,9 @@ Partial Class Form3
             End If
         End If
         MyBase.Dispose(disposing)
+        If disposing AndAlso Not (crystalReport11 Is Nothing) Then
+            crystalReport11.Dispose()
+        End If
     End Sub
 
     ' Required by the Windows Form Designer
