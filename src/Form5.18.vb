@@ -116,7 +116,7 @@ Partial Public Class Form5
             "rielokal, Inventeringsdatum, [Köptav/säljare], Leveransadress, Mottagetav, Märkn" & _
             "ingsnummer, Organisation, Organisationsdel, Prishelaleveransen, Prisperstyck, Ru" & _
             "m, [Skrot/såld/försvunnen], Såldtill, Transportföretag, Varunamn) VALUES (?, ?, " & _
-            "?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
+            "?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
         Me.OleDbInsertCommand23.Connection = Me.OleDbConnection1
         Me.OleDbInsertCommand23.Parameters.Add(New System.Data.OleDb.OleDbParameter("Antal", System.Data.OleDb.OleDbType.VarWChar, 50, "Antal"))
         Me.OleDbInsertCommand23.Parameters.Add(New System.Data.OleDb.OleDbParameter("Budets_namn", System.Data.OleDb.OleDbType.VarWChar, 50, "Budets namn"))
