@@ -98,7 +98,7 @@ Partial Class Form5
         "arielokal, Inventeringsdatum, [Köptav/säljare], Leveransadress, Mottagetav, Märk" & _
         "ningsnummer, Organisation, Organisationsdel, Prishelaleveransen, Prisperstyck, R" & _
         "um, [Skrot/såld/försvunnen], Såldtill, Transportföretag, Varunamn) VALUES (?, ?, " & _
-        "?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
+        "?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
         Me.OleDbInsertCommand11.Connection = Me.OleDbConnection1
         Me.OleDbInsertCommand11.Parameters.Add(New System.Data.OleDb.OleDbParameter("Antal", System.Data.OleDb.OleDbType.VarWChar, 50, "Antal"))
         Me.OleDbInsertCommand11.Parameters.Add(New System.Data.OleDb.OleDbParameter("Budets_namn", System.Data.OleDb.OleDbType.VarWChar, 50, "Budets namn"))
