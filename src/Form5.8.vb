@@ -95,7 +95,7 @@ Partial Public Class Form5
         "arielokal, Inventeringsdatum, [Köptav/säljare], Leveransadress, Mottagetav, Mär" & _
         "kningsnummer, Organisation, Organisationsdel, Prishelaleveransen, Prisperstyck, " & _
         "Rum, [Skrot/såld/försvunnen], Såldtill, Transportföretag, Varunamn) VALUES (?, ?" & _
-        ", ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
+        ", ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
         Me.OleDbInsertCommand7.Connection = Me.OleDbConnection1
         Me.OleDbInsertCommand7.Parameters.Add(New System.Data.OleDb.OleDbParameter("Antal", System.Data.OleDb.OleDbType.VarWChar, 50, "Antal"))
         Me.OleDbInsertCommand7.Parameters.Add(New System.Data.OleDb.OleDbParameter("Budets_namn", System.Data.OleDb.OleDbType.VarWChar, 50, "Budets namn"))
