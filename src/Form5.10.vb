@@ -36,7 +36,7 @@ Partial Public Class Form5
         "rielokal, Inventeringsdatum, [Köptav/säljare], Leveransadress, Mottagetav, Märkn" & _
         "ingsnummer, Organisation, Organisationsdel, Prishelaleveransen, Prisperstyck, Ru" & _
         "m, [Skrot/såld/försvunnen], Såldtill, Transportföretag, Varunamn) VALUES (?, ?, " & _
-        "?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
+        "?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
         Me.OleDbInsertCommand12.Connection = Me.OleDbConnection1
         Me.OleDbInsertCommand12.Parameters.Add(New System.Data.OleDb.OleDbParameter("Antal", System.Data.OleDb.OleDbType.VarWChar, 50, "Antal"))
         Me.OleDbInsertCommand12.Parameters.Add(New System.Data.OleDb.OleDbParameter("Budets_namn", System.Data.OleDb.OleDbType.VarWChar, 50, "Budets namn"))
@@ -259,7 +259,7 @@ Partial Public Class Form5
         "rielokal, Inventeringsdatum, [Köptav/säljare], Leveransadress, Mottagetav, Märkn" & _
         "ingsnummer, Organisation, Organisationsdel, Prishelaleveransen, Prisperstyck, Ru" & _
         "m, [Skrot/såld/försvunnen], Såldtill, Transportföretag, Varunamn) VALUES (?, ?, " & _
-        "?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
+        "?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
         Me.OleDbInsertCommand13.Connection = Me.OleDbConnection1
         Me.OleDbInsertCommand13.Parameters.Add(New System.Data.OleDb.OleDbParameter("Antal", System.Data.OleDb.OleDbType.VarWChar, 50, "Antal"))
         Me.OleDbInsertCommand13.Parameters.Add(New System.Data.OleDb.OleDbParameter("Budets_namn", System.Data.OleDb.OleDbType.VarWChar, 50, "Budets namn"))
