@@ -66,7 +66,10 @@ Namespace Global.CrystalDecisions.Windows.Forms
             End Get
             Set(ByVal value As Object)
                 reportSourceValue = value
-                DataSource = CType(value, CrystalDecisions.CrystalReports.Engine.ReportDocument).Source
+                Dim rader As System.Data.DataTable = CType(value, CrystalDecisions.CrystalReports.Engine.ReportDocument).Source
+                ' No row to add: Mono's grid then has no cell to edit when a report without rows takes focus.
+                rader.DefaultView.AllowNew = False
+                DataSource = rader
             End Set
         End Property
     End Class
