@@ -15,9 +15,9 @@ Public Class Form2
     ''' it.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim q1 As New Form5
-       q1.Show()
-        q1 = Nothing
+        Dim Uppdatera As New Form5
+       Uppdatera.Show()
+        Uppdatera = Nothing
       
     End Sub
 
